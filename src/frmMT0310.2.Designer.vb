@@ -1,0 +1,51 @@
+Partial Class frmMT0310
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents cntPanel1 As System.Windows.Forms.Panel
+    Friend WithEvents lblMessage As System.Windows.Forms.Label
+    Friend WithEvents lbl09 As System.Windows.Forms.Label
+    Friend WithEvents lbl07 As System.Windows.Forms.Label
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents lbl11 As System.Windows.Forms.Label
+    Friend WithEvents lbl05 As System.Windows.Forms.Label
+    Friend WithEvents lbl04 As System.Windows.Forms.Label
+    Friend WithEvents lbl03 As System.Windows.Forms.Label
+    Friend WithEvents btn11 As System.Windows.Forms.Button
+    Friend WithEvents btn09 As System.Windows.Forms.Button
+    Friend WithEvents btn07 As System.Windows.Forms.Button
+    Friend WithEvents btn05 As System.Windows.Forms.Button
+    Friend WithEvents btn04 As System.Windows.Forms.Button
+    Friend WithEvents btn01 As System.Windows.Forms.Button
+    Friend WithEvents btn02 As System.Windows.Forms.Button
+    Friend WithEvents btn03 As System.Windows.Forms.Button
+    Friend WithEvents lbl01 As System.Windows.Forms.Label
+    Friend WithEvents MLmeControl1 As AxMLMECONTROLLib.AxMLmeControl
+    Friend WithEvents tab選択 As System.Windows.Forms.TabControl
+    Friend WithEvents tabPage抽出 As System.Windows.Forms.TabPage
+    Friend WithEvents lbl仕入T As System.Windows.Forms.Label
+    Friend WithEvents lbl商品F As System.Windows.Forms.Label
+    Friend WithEvents lbl担当者T As System.Windows.Forms.Label
+    Friend WithEvents lbl商品T As System.Windows.Forms.Label
+    Friend WithEvents lbl担当者F As System.Windows.Forms.Label
+    Friend WithEvents lblサイズから As System.Windows.Forms.Label
+    Friend WithEvents lbl店舗T As System.Windows.Forms.Label
+    Friend WithEvents cboサイズT As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl店舗F As System.Windows.Forms.Label
+    Friend WithEvents cboサイズF As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl店舗 As System.Windows.Forms.Label
+    Friend WithEvents txtサイズT As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl担当者 As System.Windows.Forms.Label
+    Friend WithEvents txtサイズF As NnsTextBox.NnsTextBox
+    Friend WithEvents txt店舗F As NnsTextBox.NnsTextBox
+    Friend WithEvents lblサイズ As System.Windows.Forms.Label
+    Friend WithEvents txt店舗T As NnsTextBox.NnsTextBox
+    Friend WithEvents lblサイズF As System.Windows.Forms.Label
+    Friend WithEvents txt担当者F As NnsTextBox.NnsTextBox
+    Friend WithEvents lblサイズT As System.Windows.Forms.Label
+    Friend WithEvents txt担当者T As NnsTextBox.NnsTextBox
+    Friend WithEvents lblカラーから As System.Windows.Forms.Label
+    Friend WithEvents cbo店舗F As System.Windows.Forms.ComboBox
+    Friend WithEvents cboカラーT As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo店舗T As System.Windows.Forms.ComboBox
+End Class

@@ -20,14 +20,14 @@ Partial Public Class frmMT0310
         subShowCalendar(Me.txt登録日付T)
         ' Focus moves on only when mblnOutFlag is set after the calendar, so the user stays on the
         ' field otherwise.
-        If frmMCalender.mblnOutFlag Then
+        If mFrmMCalender.mblnOutFlag Then
             Me.SelectNextControl(Me.txt登録日付T, True, True, True, True)
         End If
     End Sub
 
     Private Sub cbo最終売上F_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo最終売上F.Click
         subShowCalendar(Me.txt最終売上F)
-        If frmMCalender.mblnOutFlag Then
+        If mFrmMCalender.mblnOutFlag Then
             ' When the copy flag is 1, a From date picked from the calendar is also written into
             ' To, giving a one-day range that the user can widen.
             If gudt項目Data(C_最終売上).mintCopyFlag = 1 Then '複写フラグON
@@ -39,14 +39,14 @@ Partial Public Class frmMT0310
 
     Private Sub cbo最終売上T_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo最終売上T.Click
         subShowCalendar(Me.txt最終売上T)
-        If frmMCalender.mblnOutFlag Then
+        If mFrmMCalender.mblnOutFlag Then
             Me.SelectNextControl(Me.txt最終売上T, True, True, True, True)
         End If
     End Sub
 
     Private Sub cbo仕入日F_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo仕入日F.Click
         subShowCalendar(Me.txt仕入日F)
-        If frmMCalender.mblnOutFlag Then
+        If mFrmMCalender.mblnOutFlag Then
             ' Row 15 is the purchase date definition, which has no named constant.
             If gudt項目Data(15).mintCopyFlag = 1 Then '複写フラグON
                 Me.txt仕入日T.Text = Me.txt仕入日F.Text
@@ -57,7 +57,7 @@ Partial Public Class frmMT0310
 
     Private Sub cbo仕入日T_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo仕入日T.Click
         subShowCalendar(Me.txt仕入日T)
-        If frmMCalender.mblnOutFlag Then
+        If mFrmMCalender.mblnOutFlag Then
             Me.SelectNextControl(Me.txt仕入日T, True, True, True, True)
         End If
     End Sub

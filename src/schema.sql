@@ -1,0 +1,95 @@
+-- Tables and columns that MT0310 and its stand-ins (clsSNAME) read, for SQLite.
+-- Codes, numbers and dates (yyyymmdd) are INTEGER; names and texts are TEXT.
+
+CREATE TABLE SYOHN (
+    KAISYA  INTEGER,
+    CD      INTEGER,
+    NM      TEXT,
+    TENPO   INTEGER,
+    BUMON   INTEGER,
+    SIIRE   INTEGER,
+    MAKER   INTEGER,
+    CLASS   INTEGER,
+    ITAK    INTEGER,
+    UKINS   INTEGER,
+    DKIN    INTEGER,
+    TEIKA   INTEGER,
+    HINBAN  TEXT,
+    COLOR   TEXT,
+    SSIZE   TEXT,
+    UKIN    INTEGER,
+    DKINS   INTEGER,
+    KIKAKU  TEXT,
+    KISETU  INTEGER,
+    DELDATE INTEGER,
+    REPOT   INTEGER,
+    TANTO   INTEGER,
+    TANABAN INTEGER,
+    SETDATE INTEGER,
+    HENDATE INTEGER,
+    COLONO  INTEGER,
+    SIZENO  INTEGER
+);
+
+CREATE TABLE TENPO (
+    KAISYA  INTEGER,
+    CD      INTEGER,
+    NM      TEXT
+);
+
+CREATE TABLE BUMON (
+    KAISYA  INTEGER,
+    CD      INTEGER,
+    NM      TEXT,
+    GRUP    INTEGER
+);
+
+CREATE TABLE SIIRE (
+    KAISYA  INTEGER,
+    CD      INTEGER,
+    NM      TEXT
+);
+
+CREATE TABLE MAKER (
+    KAISYA  INTEGER,
+    CD      INTEGER,
+    NM      TEXT
+);
+
+CREATE TABLE CLASS (
+    KAISYA  INTEGER,
+    CD      INTEGER,
+    NM      TEXT
+);
+
+CREATE TABLE TANTO (
+    KAISYA  INTEGER,
+    CD      INTEGER,
+    NM      TEXT
+);
+
+CREATE TABLE SNAME (
+    KAISYA  INTEGER,
+    MAIN    INTEGER,
+    SUB     INTEGER,
+    NM      TEXT,
+    VALUE1  NUMERIC
+);
+
+CREATE TABLE SITZM (
+    KAISYA  INTEGER,
+    JAN     INTEGER,
+    KOSU    INTEGER,
+    TENPO   INTEGER,
+    DELDATE INTEGER,
+    KUBN    INTEGER,
+    S_DATE  INTEGER
+);
+
+CREATE TABLE SYOHN_H (
+    KAISYA  INTEGER,
+    TENPO   INTEGER,
+    CD      INTEGER,
+    HATEN   INTEGER,
+    HALOT   INTEGER
+);

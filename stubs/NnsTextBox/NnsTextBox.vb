@@ -22,7 +22,7 @@ Namespace NnsTextBox
         End Enum
 
         ''' <summary>
-        ''' 入力モード。数字のみ takes 0-9, 日付 takes 0-9 and "/", 英数字 takes A-Z, a-z and 0-9.
+        ''' 入力モード。数字のみ takes 0-9, 日付 takes 0-9 and "/", 英数字 takes letters, digits and symbols.
         ''' </summary>
         Public Enum USE_MODE
             数字のみ = 0
@@ -188,9 +188,8 @@ Namespace NnsTextBox
                 Case USE_MODE.日付
                     Return ("0"c <= chrKey AndAlso chrKey <= "9"c) OrElse chrKey = C_日付区切
                 Case Else
-                    Return ("0"c <= chrKey AndAlso chrKey <= "9"c) OrElse
-                           ("A"c <= chrKey AndAlso chrKey <= "Z"c) OrElse
-                           ("a"c <= chrKey AndAlso chrKey <= "z"c)
+                    ' 英数字 with CHAR_MODE 英数字記号 takes letters, digits and symbols.
+                    Return " "c <= chrKey AndAlso chrKey <= "~"c
             End Select
         End Function
 

@@ -54,6 +54,32 @@ Public Class 起動試験
     End Sub
 
     <Fact>
+    Public Sub 画面定義が無いと知らせてプログラムを終える()
+        画面試験.準備(基本データ)
+        Dim strINI As String = Path.Combine(画面試験.場所, "INI", "MT0310_タグ発行.xml")
+        File.Move(strINI, strINI & ".bak")
+        Try
+            ' The program ends with End, so it runs as its own process. Its message box is the
+            ' window titled 確認, closed here with Enter.
+            Using prc As Process = Process.Start(New ProcessStartInfo("mono", "MT0310.exe") With {.WorkingDirectory = 画面試験.場所, .UseShellExecute = False, .RedirectStandardError = True})
+                Dim blnClosed As Boolean = False
+                For i As Integer = 1 To 100
+                    Using x As Process = Process.Start("bash", "-c ""for w in $(xdotool search --name .); do [ \""$(xdotool getwindowname $w)\"" = 確認 ] && xdotool windowfocus $w key Return && exit 0; done; exit 1""")
+                        x.WaitForExit()
+                        blnClosed = (x.ExitCode = 0)
+                    End Using
+                    If blnClosed Then Exit For
+                    Threading.Thread.Sleep(200)
+                Next
+                Assert.True(blnClosed)
+                Assert.True(prc.WaitForExit(20000))
+            End Using
+        Finally
+            File.Move(strINI & ".bak", strINI)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub メニューから起動すると接続を開いたまま閉じる()
         画面試験.準備(基本データ)
         Dim objCommDB As New clsCommDB.mclsCommDB With {.mstrPATH = 画面試験.場所, .mstrPGMID = "MENU"}

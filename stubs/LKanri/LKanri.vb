@@ -1,8 +1,6 @@
 ' A plain stand-in for the layout editor LKanri.exe, the host program that the tag screen starts
 ' with F4 and waits for. It only shows a small window saying so, with a 閉じる button, and ends
 ' when that window is closed. It edits no layouts.
-Option Strict On
-Option Explicit On
 
 Imports System.Drawing
 Imports System.Windows.Forms

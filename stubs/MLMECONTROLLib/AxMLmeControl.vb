@@ -1,8 +1,6 @@
 ' A plain stand-in for the printer device: the SATO label printer's ActiveX control as the
 ' form hosts it (AxMLMECONTROLLib.AxMLmeControl). Instead of printing, Output appends one
 ' line per call to a text file beside the layout file (<layout file>.out.txt).
-Option Strict On
-Option Explicit On
 
 Imports System.IO
 Imports System.Text

@@ -1,8 +1,6 @@
 ' A plain stand-in for the SATO label printer's ActiveX type library (MLMECONTROLLib).
 ' It holds only the enums that the tag screen sets on the control. Nothing here talks to a
 ' printer.
-Option Strict On
-Option Explicit On
 
 Namespace MLMECONTROLLib
 

@@ -3,8 +3,6 @@
 ' screen relies on: it refuses keys the mode does not take, limits the Shift_JIS byte length,
 ' fills and checks the value when the box is left, selects all on entry, and moves on with
 ' Enter after the screen's own KeyDown handlers have seen the key.
-Option Strict On
-Option Explicit On
 
 Imports System.Globalization
 Imports System.Windows.Forms

@@ -1,7 +1,5 @@
 ' A plain stand-in for the label tag helper (clsLabelTag.typeSATO) that hands a grid row to the
 ' printer device's control. It goes with the plain printer stand-in in MLMECONTROLLib.
-Option Strict On
-Option Explicit On
 
 Imports System.Collections.Generic
 Imports System.Windows.Forms

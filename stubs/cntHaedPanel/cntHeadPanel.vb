@@ -1,8 +1,6 @@
 ' A plain stand-in for the maker's screen header panel (cntHaedPanel.cntHeadPanel), written
 ' from the tag screen's own code. The screen clears it with mcntHP_Init, fills mcntHP_NAME(0)
 ' to (8) and shows them with mcntHP_Disp: the title large, the rest in one line under it.
-Option Strict On
-Option Explicit On
 
 Imports System.Drawing
 Imports System.Windows.Forms

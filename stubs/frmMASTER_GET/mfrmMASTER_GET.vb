@@ -2,8 +2,6 @@
 ' from the tag screen's own code (fnc検索ByMasterGet). It lists one master's codes and names for
 ' the company, narrowed by the Cond1 range when its flag is set, and hands back the row the user
 ' picks. The Cond2 members are taken but not used: the screen always passes False there.
-Option Strict On
-Option Explicit On
 
 Imports System.Data
 Imports System.Data.OracleClient

@@ -286,6 +286,8 @@ Partial Public Class frmMT0310
       gobjCommDB.psbログ出力ERR(gstrPGMID, strSQL, Nothing)
       ExecuteSQL = -1
 
+    Finally
+      If drdOracle Is Nothing = False Then drdOracle.Close()
     End Try
 
   End Function

@@ -1,4 +1,5 @@
 ' Jobs 7 and 8: the search (F11) over the ranges in use, with or without the purchase data.
+Imports Mono.Data.Sqlite
 Imports MT0310
 Imports Xunit
 
@@ -20,6 +21,14 @@ Public Class 抽出試験
             Assert.Equal({"1001:3", "1002:1"}, 商品(t))
             Assert.Equal("2", t.部品(Of Label)("lbl抽出件数").Text)
             Assert.Equal("tabPageDgv", t.部品(Of TabControl)("tab選択").SelectedTab.Name)
+
+            ' ExecuteSQL leaves no cursor open: another connection can still write.
+            Assert.Equal(5, t.画面.ExecuteSQL("select COUNT(CD) from SYOHN"))
+            Using cnn As New SqliteConnection("Data Source=" & IO.Path.Combine(画面試験.場所, "test.db")), cmd As New SqliteCommand("UPDATE TANTO SET NM = NM", cnn)
+                cnn.Open()
+                cmd.CommandTimeout = 1
+                cmd.ExecuteNonQuery()
+            End Using
         End Using
     End Sub
 

@@ -373,13 +373,13 @@ Partial Public Class frmMT0310
       'V1.14
       Case "txt担当者F"
         lblNM = Me.lbl担当者F
-        intMasterMode = C_サイズ
+        intMasterMode = 14
         dtbWk = gdtbTanto
         lblTONM = lbl担当者T
         objToText = txt担当者T
       Case "txt担当者T"
         lblNM = Me.lbl担当者T
-        intMasterMode = C_サイズ
+        intMasterMode = 14
         dtbWk = gdtbTanto
         'ここから新規V1.20
       Case "txt棚番号F", "txt棚番号T"

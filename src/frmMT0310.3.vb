@@ -378,6 +378,8 @@ Partial Public Class frmMT0310
         Catch ex As Exception
             gobjCommDB.psbログ出力ERR(gstrPGMID, strSQL, Nothing)
             intR = -1
+        Finally
+            If dtr Is Nothing = False Then dtr.Close()
         End Try
         Return intR
     End Function
@@ -442,9 +444,9 @@ Partial Public Class frmMT0310
             .Refresh()
         End With
         mblnFlgCancel = False
-        ' A test print (F9) leaves this loop after its first pass, so it outputs at most grid row
-        ' 0 and only when that row is selected. Cancel is checked only here, after DoEvents has
-        ' let F3 or the cancel button set mblnFlgCancel.
+        ' A test print (F9) leaves this loop after the first selected row, so it outputs that row
+        ' only. Cancel is checked only here, after DoEvents has let F3 or the cancel button set
+        ' mblnFlgCancel.
         For i = 0 To dgvSyohn.RowCount - 1
             If dgvSyohn.Rows(i).Selected Then
                 nErrCode = clsTag.SetItemData(dgvSyohn.Rows(i).Cells)
@@ -461,7 +463,7 @@ Partial Public Class frmMT0310
                 End If
             End If
             My.Application.DoEvents()
-            If mblnFlgCancel Or blnTestPrint Then
+            If mblnFlgCancel Or (blnTestPrint And dgvSyohn.Rows(i).Selected) Then
                 Exit For
             End If
             With Me.ProgressBar1

@@ -254,6 +254,8 @@ Partial Public Class frmMT0310
       ' -1 marks an error, while 0 is a valid empty result.
       GetToDataTable = -1
 
+    Finally
+      If drdOracle Is Nothing = False Then drdOracle.Close()
     End Try
 
   End Function

@@ -84,10 +84,10 @@ Partial Public Class frmMT0310
         ' configured.
         If txt店舗F.Enabled Then
             Me.ActiveControl = txt店舗F
-            lblMessage.Text = gudt項目Data(1).mstrMemo1
+            lblMessage.Text = gudt項目Data(C_店舗).mstrMemo1
         ElseIf txt部門F.Enabled Then
             Me.ActiveControl = txt部門F
-            lblMessage.Text = gudt項目Data(2).mstrMemo1
+            lblMessage.Text = gudt項目Data(C_部門).mstrMemo1
         End If
         lblMessage.Refresh()
 
@@ -212,12 +212,12 @@ Partial Public Class frmMT0310
             ' Item i uses text boxes 2i-1 (from) and 2i (to). Items 10, 11 and 15 are dates, so
             ' 20080108 shows as "2008/01/08". Item 12 is text. Any other value shows plainly, with
             ' 0 as "0".
-            For i = 1 To 15
+            For i = 1 To C_MAX_項目
                 Select Case i
-                    Case 12
+                    Case C_品番
                         gcntTextBox(i * 2 - 1).Text = gudt項目Data(i).mstrInitFrom.Trim
                         gcntTextBox(i * 2).Text = gudt項目Data(i).mstrInitTo.Trim
-                    Case 10, 11, 15
+                    Case C_登録日付, C_最終売上, C_仕入日
                         gcntTextBox(i * 2 - 1).Text = Format(gudt項目Data(i).mlngInitFrom, "0000/00/00")
                         gcntTextBox(i * 2).Text = Format(gudt項目Data(i).mlngInitTo, "0000/00/00")
                     Case Else

@@ -651,7 +651,7 @@ Partial Public Class frmMT0310
             ' index above 15 without its own Case would only be counted by the check above, with
             ' no controls set up.
             lngLoopCount = lngLoopCount + 1
-        Loop Until lngLoopCount > 15
+        Loop Until lngLoopCount > C_MAX_項目
         ' Returns the highest criterion number in use, from 1 to 15. This is not the largest
         ' mintIndex or the lowest row on screen. Returns 0 when no entry has mintFlag 1.
         Return lngMaxRow

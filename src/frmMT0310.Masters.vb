@@ -11,23 +11,23 @@ Partial Public Class frmMT0310
 
     ' Each master is loaded only for items whose mintFlag is 1. A disabled item leaves its table
     ' and combos untouched.
-    If gudt項目Data(1).mintFlag = 1 Then
+    If gudt項目Data(C_店舗).mintFlag = 1 Then
       SetMasterTable("TENPO", gdtbTenpo, Me.cbo店舗F, Me.cbo店舗T)
     End If
-    If gudt項目Data(2).mintFlag = 1 Then
+    If gudt項目Data(C_部門).mintFlag = 1 Then
       SetMasterTable("BUMON", gdtbBumon, Me.cbo部門F, Me.cbo部門T)
     End If
-    If gudt項目Data(3).mintFlag = 1 Then
+    If gudt項目Data(C_仕入).mintFlag = 1 Then
       SetMasterTable("SIIRE", gdtbSiire, Me.cbo仕入F, Me.cbo仕入T)
     End If
-    If gudt項目Data(4).mintFlag = 1 Then
+    If gudt項目Data(C_メーカー).mintFlag = 1 Then
       SetMasterTable("MAKER", gdtbMaker, Me.cboメーカF, Me.cboメーカT)
     End If
-    If gudt項目Data(5).mintFlag = 1 Then
+    If gudt項目Data(C_クラス).mintFlag = 1 Then
       SetMasterTable("CLASS", gdtbClass, Me.cboクラスF, Me.cboクラスT)
     End If
     '担当者
-    If gudt項目Data(8).mintFlag = 1 Then
+    If gudt項目Data(C_担当者).mintFlag = 1 Then
       SetMasterTable("TANTO", gdtbTanto, Me.cbo担当者F, Me.cbo担当者T)
     End If
     ' Colour and size come from SNAME, with MAIN values 8 and 6, rather than from their own

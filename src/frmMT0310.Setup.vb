@@ -47,8 +47,7 @@ Partial Public Class frmMT0310
     Private Sub cbo仕入日F_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo仕入日F.Click
         subShowCalendar(Me.txt仕入日F)
         If mFrmMCalender.mblnOutFlag Then
-            ' Row 15 is the purchase date definition, which has no named constant.
-            If gudt項目Data(15).mintCopyFlag = 1 Then '複写フラグON
+            If gudt項目Data(C_仕入日).mintCopyFlag = 1 Then '複写フラグON
                 Me.txt仕入日T.Text = Me.txt仕入日F.Text
             End If
             Me.SelectNextControl(Me.txt仕入日F, True, True, True, True)
@@ -366,28 +365,26 @@ Partial Public Class frmMT0310
 
         Dim strData() As String
 
-        ' Row numbers in gudt項目Data: 0 is the title, 1 to 9 the code ranges, 10 to 14 the named
-        ' constants, 15 the purchase date. The array needs at least 16 elements.
         strData = Split(mXml画面定義.Xmlタイトル, ",")
-        sub各項目定義変換処理(strData, 0)
+        sub各項目定義変換処理(strData, C_タイトル)
         strData = Split(mXml画面定義.Xml店舗, ",")
-        sub各項目定義変換処理(strData, 1)
+        sub各項目定義変換処理(strData, C_店舗)
         strData = Split(mXml画面定義.Xml部門, ",")
-        sub各項目定義変換処理(strData, 2)
+        sub各項目定義変換処理(strData, C_部門)
         strData = Split(mXml画面定義.Xml仕入, ",")
-        sub各項目定義変換処理(strData, 3)
+        sub各項目定義変換処理(strData, C_仕入)
         strData = Split(mXml画面定義.Xmlメーカー, ",")
-        sub各項目定義変換処理(strData, 4)
+        sub各項目定義変換処理(strData, C_メーカー)
         strData = Split(mXml画面定義.Xmlクラス, ",")
-        sub各項目定義変換処理(strData, 5)
+        sub各項目定義変換処理(strData, C_クラス)
         strData = Split(mXml画面定義.Xmlレポート, ",")
-        sub各項目定義変換処理(strData, 6)
+        sub各項目定義変換処理(strData, C_レポート)
         strData = Split(mXml画面定義.Xml商品, ",")
-        sub各項目定義変換処理(strData, 7)
+        sub各項目定義変換処理(strData, C_商品)
         strData = Split(mXml画面定義.Xml担当者, ",")
-        sub各項目定義変換処理(strData, 8)
+        sub各項目定義変換処理(strData, C_担当者)
         strData = Split(mXml画面定義.Xml棚番号, ",")
-        sub各項目定義変換処理(strData, 9)
+        sub各項目定義変換処理(strData, C_棚番号)
         strData = Split(mXml画面定義.Xml登録日付, ",")
         sub各項目定義変換処理(strData, C_登録日付)
         strData = Split(mXml画面定義.Xml最終売上, ",")
@@ -402,7 +399,7 @@ Partial Public Class frmMT0310
         ' whatever it already held, including its copy flag.
         If mXml画面定義.Xml仕入日 Is Nothing = False Then
             strData = Split(mXml画面定義.Xml仕入日, ",")
-            sub各項目定義変換処理(strData, 15)
+            sub各項目定義変換処理(strData, C_仕入日)
         End If
     End Sub
 
@@ -425,19 +422,17 @@ Partial Public Class frmMT0310
             .mintTabStop = strData(7)
             .mintHome = strData(8)
             .mintOrder = strData(9)
-            ' C_登録日付 to C_サイズ are reused as field positions 10 to 14, so changing those constants
-            ' also changes which fields are read.
-            .mintNoteFlag = strData(C_登録日付)
-            .mstrNoteContents = strData(C_最終売上)
-            .mintToTxtFlag = strData(C_品番)
+            .mintNoteFlag = strData(10)
+            .mstrNoteContents = strData(11)
+            .mintToTxtFlag = strData(12)
             ' Only the 品番 row keeps its initial From and To values as trimmed text. Every other
             ' row converts them to Long and needs numeric text.
             If intI = C_品番 Then
-                .mstrInitFrom = strData(C_カラー).Trim
-                .mstrInitTo = strData(C_サイズ).Trim
+                .mstrInitFrom = strData(13).Trim
+                .mstrInitTo = strData(14).Trim
             Else
-                .mlngInitFrom = strData(C_カラー)
-                .mlngInitTo = strData(C_サイズ)
+                .mlngInitFrom = strData(13)
+                .mlngInitTo = strData(14)
             End If
             .mintNnsMaxByte = strData(15)
             .mintCopyFlag = strData(16)

@@ -15,7 +15,7 @@ Partial Public Class frmMT0310
 
     ' Items 1 to 14 have a Case here. Item 15, the purchase date, has no Case and goes into
     ' MakeSQL_SITZM instead.
-    For i = 1 To 15
+    For i = 1 To C_MAX_項目
 
       With gudt項目Data(i)
 
@@ -23,7 +23,7 @@ Partial Public Class frmMT0310
 
           Select Case i
 
-            Case 1 ' 店舗コード
+            Case C_店舗
               ' A range of 0 to 99999 is the full store range, so no condition is added. CInt
               ' throws on blank or non-numeric text, and nothing in this function catches it.
               If (CInt(txt店舗F.Text) = 0 And CInt(txt店舗T.Text) = 99999) Then
@@ -33,7 +33,7 @@ Partial Public Class frmMT0310
                 strWhere = strWhere & " AND  A.TENPO BETWEEN " & CInt(txt店舗F.Text) & " AND " & CInt(txt店舗T.Text)
               End If
 
-            Case 2 ' 部門
+            Case C_部門
               If (CInt(txt部門F.Text) = 0 And CInt(txt部門T.Text) = 9999) Then
               ElseIf CInt(txt部門F.Text) = CInt(txt部門T.Text) Or .mintToTxtFlag = 0 Then
                 strWhere = strWhere & " AND  A.BUMON = " & CInt(txt部門F.Text)
@@ -41,7 +41,7 @@ Partial Public Class frmMT0310
                 strWhere = strWhere & " AND  A.BUMON BETWEEN " & CInt(txt部門F.Text) & " AND " & CInt(txt部門T.Text)
               End If
 
-            Case 3 ' 仕入先
+            Case C_仕入
               If (CInt(txt仕入F.Text) = 0 And CInt(txt仕入T.Text) = 999999) Then
               ElseIf CInt(txt仕入F.Text) = CInt(txt仕入T.Text) Or .mintToTxtFlag = 0 Then
                 strWhere = strWhere & " AND  A.SIIRE = " & CInt(txt仕入F.Text)
@@ -49,7 +49,7 @@ Partial Public Class frmMT0310
                 strWhere = strWhere & " AND  A.SIIRE BETWEEN " & CInt(txt仕入F.Text) & " AND " & CInt(txt仕入T.Text)
               End If
 
-            Case 4 ' メーカー
+            Case C_メーカー
               If (CInt(txtメーカF.Text) = 0 And CInt(txtメーカT.Text) = 999999999) Then
               ElseIf CInt(txtメーカF.Text) = CInt(txtメーカT.Text) Or .mintToTxtFlag = 0 Then
                 strWhere = strWhere & " AND  A.MAKER = " & CInt(txtメーカF.Text)
@@ -57,7 +57,7 @@ Partial Public Class frmMT0310
                 strWhere = strWhere & " AND  A.MAKER BETWEEN " & CInt(txtメーカF.Text) & " AND " & CInt(txtメーカT.Text)
               End If
 
-            Case 5 ' クラス
+            Case C_クラス
               ' Class has no full-range check, so a selected class always adds a condition.
               If CInt(txtクラスF.Text) = CInt(txtクラスT.Text) Or .mintToTxtFlag = 0 Then
                 strWhere = strWhere & " AND  A.CLASS = " & CInt(txtクラスF.Text)
@@ -65,7 +65,7 @@ Partial Public Class frmMT0310
                 strWhere = strWhere & " AND  A.CLASS BETWEEN " & CInt(txtクラスF.Text) & " AND " & CInt(txtクラスT.Text)
               End If
 
-            Case 6 ' レポート
+            Case C_レポート
               If (CInt(txtレポートF.Text) = 0 And CInt(txtレポートT.Text) = 9999) Then
               ElseIf CInt(txtレポートF.Text) = CInt(txtレポートT.Text) Or .mintToTxtFlag = 0 Then
                 strWhere = strWhere & " AND  A.REPOT = " & CInt(txtレポートF.Text)
@@ -73,7 +73,7 @@ Partial Public Class frmMT0310
                 strWhere = strWhere & " AND  A.REPOT BETWEEN " & CInt(txtレポートF.Text) & " AND " & CInt(txtレポートT.Text)
               End If
 
-            Case 7 ' 商品
+            Case C_商品
               ' CLng because the item code's open upper bound 9999999999999 is beyond the Integer
               ' maximum of 2147483647; CInt would overflow here.
               If (CLng(txt商品F.Text) = 0 And CLng(txt商品T.Text) = 9999999999999) Then
@@ -83,7 +83,7 @@ Partial Public Class frmMT0310
                 strWhere = strWhere & " AND  A.CD    BETWEEN " & CLng(txt商品F.Text) & " AND " & CLng(txt商品T.Text)
               End If
 
-            Case 8 ' 担当者
+            Case C_担当者
               If (CLng(txt担当者F.Text) = 0 And CLng(txt担当者T.Text) = 99999) Then
               ElseIf CLng(txt担当者F.Text) = CLng(txt担当者T.Text) Or .mintToTxtFlag = 0 Then
                 strWhere = strWhere & " AND  A.TANTO = " & CLng(txt担当者F.Text)
@@ -91,7 +91,7 @@ Partial Public Class frmMT0310
                 strWhere = strWhere & " AND  A.TANTO BETWEEN " & CLng(txt担当者F.Text) & " AND " & CLng(txt担当者T.Text)
               End If
 
-            Case 9 ' 棚番
+            Case C_棚番号
               If (CInt(txt棚番号F.Text) = 0 And CInt(txt棚番号T.Text) = 99999999) Then
               ElseIf CInt(txt棚番号F.Text) = CInt(txt棚番号T.Text) Or .mintToTxtFlag = 0 Then
                 strWhere = strWhere & " AND  A.TANABAN = " & CInt(txt棚番号F.Text)
@@ -99,7 +99,7 @@ Partial Public Class frmMT0310
                 strWhere = strWhere & " AND  A.TANABAN BETWEEN " & CInt(txt棚番号F.Text) & " AND " & CInt(txt棚番号T.Text)
               End If
 
-            Case 10 ' 登録日付
+            Case C_登録日付
               ' Slashes are removed so the date compares as an 8-digit yyyymmdd number. 0 to
               ' 99999999 means no date limit.
               If (CInt(Replace(txt登録日付F.Text, "/", "")) = 0 And CInt(Replace(txt登録日付T.Text, "/", "")) = 99999999) Then
@@ -109,7 +109,7 @@ Partial Public Class frmMT0310
                 strWhere = strWhere & " AND  A.SETDATE BETWEEN " & CInt(Replace(txt登録日付F.Text, "/", "")) & " AND " & CInt(Replace(txt登録日付T.Text, "/", ""))
               End If
 
-            Case 11 ' 最終売上
+            Case C_最終売上
               If (CInt(Replace(txt最終売上F.Text, "/", "")) = 0 And CInt(Replace(txt最終売上T.Text, "/", "")) = 99999999) Then
               ElseIf CInt(Replace(txt最終売上F.Text, "/", "")) = CInt(Replace(txt最終売上T.Text, "/", "")) Or .mintToTxtFlag = 0 Then
                 strWhere = strWhere & " AND  A.HENDATE = " & CInt(Replace(txt最終売上F.Text, "/", ""))
@@ -117,7 +117,7 @@ Partial Public Class frmMT0310
                 strWhere = strWhere & " AND  A.HENDATE BETWEEN " & CInt(Replace(txt最終売上F.Text, "/", "")) & " AND " & CInt(Replace(txt最終売上T.Text, "/", ""))
               End If
 
-            Case 12 ' 品番
+            Case C_品番
               ' A blank From is replaced with one space, and the text box is changed as well. This
               ' matches rows whose HINBAN is null, because NVL turns them into ' '.
               If Trim(txt品番F.Text) = "" Then
@@ -130,7 +130,7 @@ Partial Public Class frmMT0310
                 strWhere = strWhere & " AND  NVL(A.HINBAN,' ') BETWEEN '" & Replace(txt品番F.Text, "'", "''") & "' AND '" & Replace(txt品番T.Text, "'", "''") & "'"
               End If
 
-            Case 13 ' カラー
+            Case C_カラー
               If (CInt(txtカラーF.Text) = 0 And CInt(txtカラーT.Text) = 9999) Then
               ElseIf CInt(txtカラーF.Text) = CInt(txtカラーT.Text) Or .mintToTxtFlag = 0 Then
                 strWhere = strWhere & " AND  A.COLONO = " & CInt(txtカラーF.Text)
@@ -138,7 +138,7 @@ Partial Public Class frmMT0310
                 strWhere = strWhere & " AND  A.COLONO BETWEEN " & CInt(txtカラーF.Text) & " AND " & CInt(txtカラーT.Text)
               End If
 
-            Case 14 ' サイズ
+            Case C_サイズ
               If (CInt(txtサイズF.Text) = 0 And CInt(txtサイズT.Text) = 9999) Then
               ElseIf CInt(txtサイズF.Text) = CInt(txtサイズT.Text) Or .mintToTxtFlag = 0 Then
                 strWhere = strWhere & " AND  A.SIZENO = " & CInt(txtサイズF.Text)
@@ -188,7 +188,7 @@ Partial Public Class frmMT0310
 
     ' Only mintToTxtFlag is checked here, not mintFlag. The store range therefore applies even
     ' when store is not a selected item.
-    With gudt項目Data(1) '店舗
+    With gudt項目Data(C_店舗)
 
       If (CInt(txt店舗F.Text) = 0 And CInt(txt店舗T.Text) = 99999) Then
       ElseIf CInt(txt店舗F.Text) = CInt(txt店舗T.Text) Or .mintToTxtFlag = 0 Then
@@ -199,7 +199,7 @@ Partial Public Class frmMT0310
 
     End With
 
-    With gudt項目Data(15) '仕入日
+    With gudt項目Data(C_仕入日)
 
       If (CInt(Replace(txt仕入日F.Text, "/", "")) = 0 And CInt(Replace(txt仕入日T.Text, "/", "")) = 99999999) Then
       ElseIf CInt(Replace(txt仕入日F.Text, "/", "")) = CInt(Replace(txt仕入日T.Text, "/", "")) Or .mintToTxtFlag = 0 Then

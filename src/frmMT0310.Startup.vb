@@ -17,7 +17,7 @@ Partial Public Class frmMT0310
     ''' <summary>
     ''' Bounds are inclusive, so this array holds 16 items.
     ''' </summary>
-    Public gudt項目Data(15) As 項目
+    Public gudt項目Data(C_MAX_項目) As 項目
     ''' <summary>
     ''' Bounds are inclusive, so this array holds 31 text boxes.
     ''' </summary>
@@ -88,7 +88,7 @@ Partial Public Class frmMT0310
             If gobjCommDB.gintSYS_TYPE = 1 Then
                 gblnASP = True
 
-                btn12.Width += C_登録日付
+                btn12.Width += 10
                 btn12.Text = "データ作成"
                 Label1.Visible = False
                 Label6.Visible = False

@@ -146,7 +146,7 @@ Partial Public Class frmMT0310
                 mblnFlgCancel = True
             Case Keys.F4
                 If btn04.Visible Then
-                    CallLayoutUtilty()
+                    CallLayoutUtility()
                 End If
             Case Keys.F5
                 If btn05.Visible Then
@@ -198,7 +198,7 @@ Partial Public Class frmMT0310
 
 #Region "レイアウト編集クリック F4"
     Private Sub btn04_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn04.Click
-        CallLayoutUtilty()
+        CallLayoutUtility()
     End Sub
 #End Region
 
@@ -393,9 +393,9 @@ Partial Public Class frmMT0310
         Dim nErrCode As Integer
         Dim i As Integer
         Dim strErrMsg As String = ""
-        Dim GetTenpoCode As Integer
+        Dim intPortNo As Integer
 
-        GetTenpoCode = 1
+        intPortNo = 1
         Dim strAppPath As String = Application.StartupPath & "\Label\"
 
         ' On remote sessions the test flag is not passed on, so F9 and F12 both write every
@@ -423,7 +423,7 @@ Partial Public Class frmMT0310
         End With
         Dim clsTag As typeSATO = New typeSATO(MLmeControl1)
 
-        nErrCode = MLmeControl1.OpenPort(GetTenpoCode)
+        nErrCode = MLmeControl1.OpenPort(intPortNo)
         If nErrCode <> 0 Then
             strErrMsg = "プリンター オープンエラー。" & nErrCode.ToString
             MessageBox.Show(strErrMsg, "確認", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -489,11 +489,6 @@ Partial Public Class frmMT0310
         Dim j As Integer
         Dim strErrMsg As String = ""
         Dim strTempTagData As String = ""
-        Dim GetTenpoCode As Integer
-
-        GetTenpoCode = 1
-        Dim strAppPath As String = Application.StartupPath & "\Label\"
-
         Dim strLabel As String = ""
         If CheckClientDir("処理を中止します。") = False Then
             Exit Sub
@@ -635,7 +630,7 @@ Partial Public Class frmMT0310
         Return True
     End Function
     'レイアウト編集アプリケーションをコール
-    Private Sub CallLayoutUtilty()
+    Private Sub CallLayoutUtility()
         Dim strAppPath As String = Application.StartupPath & "\Label\LKanri.exe"
 
         If My.Computer.FileSystem.FileExists(strAppPath) Then
@@ -717,8 +712,8 @@ Partial Public Class frmMT0310
 
 #End Region
 
-#Region "DataGridView1のEDIT専用イベント"
-    Private Sub DataGridView1_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) _
+#Region "dgvSyohnのEDIT専用イベント"
+    Private Sub dgvSyohn_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) _
     Handles dgvSyohn.EditingControlShowing
 
         ' The editing control is reused between edits, so handlers added here are removed in
@@ -745,7 +740,7 @@ Partial Public Class frmMT0310
         End If
     End Sub
 
-    Private Sub DataGridView1_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) _
+    Private Sub dgvSyohn_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) _
         Handles dgvSyohn.CellEndEdit
         RemoveHandler TextEditCtrl.KeyPress, AddressOf TextEditCtrl_KeyPress
         RemoveHandler TextEditCtrl.TextChanged, AddressOf TextEditCtrl_TextChanged
@@ -926,9 +921,7 @@ Partial Public Class frmMT0310
                 DirectCast(sender, ComboBox).SetBounds(.Left + .Width, .Top, DirectCast(sender, ComboBox).Width - .Width, DirectCast(sender, ComboBox).Height)
             End With
         End With
-        With DirectCast(DirectCast(sender, ComboBox).Tag, Control)
-            Me.SelectNextControl(DirectCast(DirectCast(sender, ComboBox).Tag, Control), True, True, True, True)
-        End With
+        Me.SelectNextControl(DirectCast(DirectCast(sender, ComboBox).Tag, Control), True, True, True, True)
     End Sub
 
 

@@ -301,7 +301,7 @@ Partial Public Class frmMT0310
     Dim lblTONM As Label = Nothing
     Dim objToText As TextBox = Nothing
     Dim dtbWk As DataTable = Nothing
-    Dim dblData As Long
+    Dim lngData As Long
 
 
     objBox = CType(sender, TextBox)
@@ -428,11 +428,11 @@ Partial Public Class frmMT0310
         lblNM.Text = dtbWk.Rows(intCboSelIndex).Item("NM").ToString
       Else
         If blnShowMasterGet Then
-          dblData = fnc検索ByMasterGet(intMasterMode, lblNM)
+          lngData = fnc検索ByMasterGet(intMasterMode, lblNM)
           ' A value of -1 means the lookup was not confirmed. The code is then kept and the name
           ' is looked up again from the cached table, so the label matches the typed code.
-          If -1 < dblData Then
-            objBox.Text = dblData.ToString
+          If -1 < lngData Then
+            objBox.Text = lngData.ToString
           Else
             lblNM.Text = fncGetNM_MyTable(dtbWk, Val(objBox.Text))
           End If
@@ -526,9 +526,8 @@ Partial Public Class frmMT0310
   '--------------------------------
   Private Function fnc検索ByMasterGet(ByVal intMaster As Integer, Optional ByVal lblNM As Label = Nothing) As Long
 
-    Dim dblRet As Long = -1
+    Dim lngRet As Long = -1
     Dim frmMG As frmMASTER_GET.mfrmMASTER_GET
-    Dim intNextCtrl As Integer
 
     frmMG = New frmMASTER_GET.mfrmMASTER_GET
 
@@ -587,16 +586,15 @@ Partial Public Class frmMT0310
       ' Focus moves to the next control only when a code was chosen. Otherwise -1 is returned and
       ' focus stays put.
       If .mblnOutFlag Then
-        intNextCtrl = intMaster
         Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-        dblRet = .mlngOutCD
+        lngRet = .mlngOutCD
         If Not lblNM Is Nothing Then
           lblNM.Text = .mstrOutNM.TrimEnd
         End If
       End If
     End With
 
-    Return dblRet
+    Return lngRet
 
   End Function
   '--------- V2.0.0.8 --------<<<<<
@@ -606,104 +604,101 @@ Partial Public Class frmMT0310
   '-------------------------------------------------------------------------------
   Private Function Fnc商品_MakeSQL() As String
 
-    Dim mstrSQL As String = Nothing
-    Dim strSQL_From As String = Nothing
-    Dim blnSITZM As Boolean = True    'V1.13
-    Dim blnShokai As Boolean = False    'V1.13
+    Dim strSQL As String = Nothing
 
     ' InvariantCulture keeps a "." decimal point in the SQL text whatever the user's locale. Empty
     ' or non-numeric input becomes 0.
     Dim strSUURYO As String = Val(Me.txt枚数.Text).ToString(System.Globalization.CultureInfo.InvariantCulture)
-    Dim mstrSITZM As String
+    Dim strSITZM As String
 
-    mstrSITZM = MakeSQL_SITZM() '初期在庫設定からの抽出
+    strSITZM = MakeSQL_SITZM() '初期在庫設定からの抽出
 
     ' The SITZM text goes before SELECT, so it has to be valid SQL in that position. An empty
     ' string means no JAN_SITZM join and a constant count.
-    mstrSQL = mstrSITZM '初期在庫設定からの抽出
+    strSQL = strSITZM '初期在庫設定からの抽出
 
-    mstrSQL &= "SELECT "
-    If mstrSITZM = "" Then
+    strSQL &= "SELECT "
+    If strSITZM = "" Then
       '更新日 : 2016/06/28 V2.0.0.5 -->>
-      mstrSQL &= strSUURYO & " AS MAISUU"
+      strSQL &= strSUURYO & " AS MAISUU"
       '更新日 : 2016/06/28 V2.0.0.5<<--
     Else
       ' When the JAN_SITZM rows are used, a stored count of 0 falls back to the screen default.
       ' For example, a default of 3 with KOSU 0 gives 3, and KOSU 5 gives 5.
-      mstrSQL &= " decode(S.KOSU, 0," & strSUURYO & ", S.KOSU) AS MAISUU"
+      strSQL &= " decode(S.KOSU, 0," & strSUURYO & ", S.KOSU) AS MAISUU"
     End If
 
 
-    mstrSQL &= "   ,NVL(A.CD    ,0 ) AS CD "
-    mstrSQL &= "   ,NVL(A.NM   ,' ') AS NM "
-    mstrSQL &= "   ,NVL(A.TENPO ,0 ) AS TENPO "
-    mstrSQL &= "   ,NVL(A.BUMON ,0 ) AS BUMON "
-    mstrSQL &= "   ,NVL(A.SIIRE ,0 ) AS SIIRE "
-    mstrSQL &= "   ,NVL(A.MAKER ,0 ) AS MAKER "
-    mstrSQL &= "   ,NVL(A.CLASS ,0 ) AS CLASS "
-    mstrSQL &= "   ,NVL(A.ITAK  ,0 ) AS ITAK "
-    mstrSQL &= "   ,NVL(A.UKINS ,0 ) AS UKINS "
-    mstrSQL &= "   ,NVL(A.DKIN  ,0 ) AS DKIN  "
-    mstrSQL &= "   ,NVL(A.TEIKA ,0 ) AS TEIKA "
-    mstrSQL &= "   ,NVL(B.NM     ,' ') AS TENPO_NM    "
-    mstrSQL &= "   ,NVL(C.NM     ,' ') AS BUMON_NM    "
-    mstrSQL &= "   ,NVL(D.NM     ,' ') AS SIIRE_NM    "
-    mstrSQL &= "   ,NVL(E.NM     ,' ') AS MAKER_NM    "
-    mstrSQL &= "   ,NVL(A.HINBAN, ' ') AS HINBAN"
-    mstrSQL &= "   ,NVL(A.COLOR , ' ') AS COLOR "
-    mstrSQL &= "   ,NVL(A.SSIZE  , ' ') AS SSIZE  "
-    mstrSQL &= "   ,NVL(A.UKIN  ,0 ) AS UKIN  "
-    mstrSQL &= "   ,NVL(A.DKINS ,0 ) AS DKINS "
+    strSQL &= "   ,NVL(A.CD    ,0 ) AS CD "
+    strSQL &= "   ,NVL(A.NM   ,' ') AS NM "
+    strSQL &= "   ,NVL(A.TENPO ,0 ) AS TENPO "
+    strSQL &= "   ,NVL(A.BUMON ,0 ) AS BUMON "
+    strSQL &= "   ,NVL(A.SIIRE ,0 ) AS SIIRE "
+    strSQL &= "   ,NVL(A.MAKER ,0 ) AS MAKER "
+    strSQL &= "   ,NVL(A.CLASS ,0 ) AS CLASS "
+    strSQL &= "   ,NVL(A.ITAK  ,0 ) AS ITAK "
+    strSQL &= "   ,NVL(A.UKINS ,0 ) AS UKINS "
+    strSQL &= "   ,NVL(A.DKIN  ,0 ) AS DKIN  "
+    strSQL &= "   ,NVL(A.TEIKA ,0 ) AS TEIKA "
+    strSQL &= "   ,NVL(B.NM     ,' ') AS TENPO_NM    "
+    strSQL &= "   ,NVL(C.NM     ,' ') AS BUMON_NM    "
+    strSQL &= "   ,NVL(D.NM     ,' ') AS SIIRE_NM    "
+    strSQL &= "   ,NVL(E.NM     ,' ') AS MAKER_NM    "
+    strSQL &= "   ,NVL(A.HINBAN, ' ') AS HINBAN"
+    strSQL &= "   ,NVL(A.COLOR , ' ') AS COLOR "
+    strSQL &= "   ,NVL(A.SSIZE  , ' ') AS SSIZE  "
+    strSQL &= "   ,NVL(A.UKIN  ,0 ) AS UKIN  "
+    strSQL &= "   ,NVL(A.DKINS ,0 ) AS DKINS "
     ' The F columns, the SYOHN_H table and its join conditions are all gated on the same gblnASP
     ' test and must change together.
     If gblnASP = False Then  'V2.0.0.8
-      mstrSQL &= "   ,NVL(A.KIKAKU ,' ' ) AS KIKAKU "
-      mstrSQL &= "   ,NVL(F.HATEN ,0 ) AS HATEN "
-      mstrSQL &= "   ,NVL(F.HALOT ,0 ) AS HALOT "
+      strSQL &= "   ,NVL(A.KIKAKU ,' ' ) AS KIKAKU "
+      strSQL &= "   ,NVL(F.HATEN ,0 ) AS HATEN "
+      strSQL &= "   ,NVL(F.HALOT ,0 ) AS HALOT "
     End If
     If gintAddItem = 2 Then    'V1.15
-      mstrSQL &= "   ,NVL(A.KISETU ,0 ) AS KISETU "
+      strSQL &= "   ,NVL(A.KISETU ,0 ) AS KISETU "
     End If
 
     'SQLの設定  2000/02/02
-    mstrSQL &= "  FROM SYOHN A, TENPO B, BUMON C, SIIRE D, MAKER E"
+    strSQL &= "  FROM SYOHN A, TENPO B, BUMON C, SIIRE D, MAKER E"
     If gblnASP = False Then  'V2.0.0.8
-      mstrSQL &= " , SYOHN_H F"
+      strSQL &= " , SYOHN_H F"
     End If
-    If mstrSITZM <> "" Then
-      mstrSQL &= ", JAN_SITZM S"
+    If strSITZM <> "" Then
+      strSQL &= ", JAN_SITZM S"
     End If
-    mstrSQL &= " WHERE A.KAISYA= " & gintIni会社
-    mstrSQL &= "   AND A.DELDATE =  0 "
+    strSQL &= " WHERE A.KAISYA= " & gintIni会社
+    strSQL &= "   AND A.DELDATE =  0 "
     ' These are Oracle (+) outer joins, so products with no matching store, department, supplier
     ' or maker are still returned, with a blank name from NVL.
-    mstrSQL &= "   AND A.KAISYA = B.KAISYA(+)"
-    mstrSQL &= "   AND A.TENPO = B.CD(+)"
-    mstrSQL &= "   AND A.KAISYA = C.KAISYA(+)"
-    mstrSQL &= "   AND A.BUMON = C.CD(+)"
-    mstrSQL &= "   AND A.KAISYA = D.KAISYA(+)"
-    mstrSQL &= "   AND A.SIIRE = D.CD(+)"
-    mstrSQL &= "   AND A.KAISYA = E.KAISYA(+)"
-    mstrSQL &= "   AND A.MAKER = E.CD(+)"
+    strSQL &= "   AND A.KAISYA = B.KAISYA(+)"
+    strSQL &= "   AND A.TENPO = B.CD(+)"
+    strSQL &= "   AND A.KAISYA = C.KAISYA(+)"
+    strSQL &= "   AND A.BUMON = C.CD(+)"
+    strSQL &= "   AND A.KAISYA = D.KAISYA(+)"
+    strSQL &= "   AND A.SIIRE = D.CD(+)"
+    strSQL &= "   AND A.KAISYA = E.KAISYA(+)"
+    strSQL &= "   AND A.MAKER = E.CD(+)"
     If gblnASP = False Then  'V2.0.0.8
-      mstrSQL &= "   AND A.KAISYA = F.KAISYA(+)"
-      mstrSQL &= "   AND A.TENPO = F.TENPO(+)"
-      mstrSQL &= "   AND A.CD = F.CD(+)"
+      strSQL &= "   AND A.KAISYA = F.KAISYA(+)"
+      strSQL &= "   AND A.TENPO = F.TENPO(+)"
+      strSQL &= "   AND A.CD = F.CD(+)"
     End If
-    If mstrSITZM <> "" Then   '初期在庫設定からの抽出
-      mstrSQL &= " and A.CD = S.JAN"
+    If strSITZM <> "" Then   '初期在庫設定からの抽出
+      strSQL &= " and A.CD = S.JAN"
 
       ' When the lock setting is non-zero, initial-stock rows match on JAN only, whatever their
       ' store.
       If gintSyohnTenpoLock = 0 Then  '' V1.17 初期在庫設定の店マスターを見ない設定追加 V1.11
-        mstrSQL &= " and A.TENPO = S.TENPO"
+        strSQL &= " and A.TENPO = S.TENPO"
       End If
     End If
 
     ' The range conditions are appended after the join conditions.
-    mstrSQL &= Fnc商品_Where()
+    strSQL &= Fnc商品_Where()
 
-    Return (mstrSQL)
+    Return (strSQL)
   End Function
 
 #End Region

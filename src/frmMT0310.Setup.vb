@@ -84,8 +84,6 @@ Partial Public Class frmMT0310
     End Sub
 
     Private Sub SetPrinterDrivers(ByVal strFindPrinter As String, ByVal cbo As ComboBox)
-        Dim prSetting As New Printing.PrinterSettings
-
         For Each name As String In Printing.PrinterSettings.InstalledPrinters
             ' This is a case-sensitive substring match on the printer name. An empty search string
             ' matches every installed printer.
@@ -238,7 +236,7 @@ Partial Public Class frmMT0310
 
     Private Sub Init_FuncPanel()
 
-        Dim cFUNCTION_KEY_FOLE As Color = Color.Black
+        Dim cFUNCTION_KEY_FORE As Color = Color.Black
         Dim cFUNCTION_KEY_FORE_F5 As Color = Color.FromArgb(40, 255, 40)
         Dim cFUNCTION_KEY_FORE_F6 As Color = Color.FromArgb(255, 130, 0)
         Dim cFUNCTION_KEY_FORE_F7 As Color = Color.FromArgb(255, 0, 130)
@@ -261,7 +259,7 @@ Partial Public Class frmMT0310
         Me.btn03.ForeColor = Color.Red
         'F4
         Me.btn04.BackColor = cFUNCTION_KEY_BACK0
-        Me.btn04.ForeColor = cFUNCTION_KEY_FOLE
+        Me.btn04.ForeColor = cFUNCTION_KEY_FORE
         'F5
         Me.btn05.BackColor = cFUNCTION_KEY_BACK1
         Me.btn05.ForeColor = cFUNCTION_KEY_FORE_F5

@@ -223,7 +223,6 @@ Partial Public Class frmMT0310
 
     Dim cmdOracle As OracleCommand
     Dim drdOracle As OracleDataReader
-    Dim i As Integer
 
     GetToDataTable = 0
     cmdOracle = New OracleCommand

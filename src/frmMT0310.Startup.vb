@@ -57,9 +57,7 @@ Partial Public Class frmMT0310
 
     Private Sub frmMT0310_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim strMSG As String = ""
-        Dim intCNT2 As Integer
-
-        intCNT2 = 0
+        Dim intLastItem As Integer
 
         ' With no shared object passed in, the form opens its own, and a failed start ends the
         ' whole process.
@@ -132,11 +130,11 @@ Partial Public Class frmMT0310
         ' Layout is suspended while many controls are placed, so it is recalculated once on
         ' resume.
         Me.SuspendLayout()
-        intCNT2 = fnc画面項目セット処理() '画面NO指定
+        intLastItem = fnc画面項目セット処理() '画面NO指定
         Me.ResumeLayout()
         ' gcntTextBox holds 31 boxes (0 to 30), so the count returned above must stay at 15 or
         ' less. For example, a count of 3 picks box 6 as the last one.
-        mstrLastTextBoxName = gcntTextBox(intCNT2 * 2).Name
+        mstrLastTextBoxName = gcntTextBox(intLastItem * 2).Name
 
 
     End Sub
